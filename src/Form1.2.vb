@@ -621,8 +621,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub NormalToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NormalToolStripMenuItem.Click, NotifyIcon1.DoubleClick
-        Show()
         WindowState = FormWindowState.Normal
+        ' Unter Mono kommt der neue Zustand erst über die Nachrichtenschleife; vorher würde Resize wieder verbergen.
+        Do While WindowState = FormWindowState.Minimized
+            Application.DoEvents()
+        Loop
+        Show()
     End Sub
 
     Private Sub HistoryLoeschenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HistoryLoeschenToolStripMenuItem.Click
