@@ -38,8 +38,7 @@ Namespace System.Management
             AddAttr(req, &H42, "requesting-user-name", Environment.UserName)
             AddAttr(req, &H44, "which-jobs", "not-completed")
             AddAttr(req, &H22, "my-jobs", New Byte() {0})
-            AddAttr(req, &H44, "requested-attributes", "job-id")
-            AddAttr(req, &H44, "", "job-impressions")
+            AddAttr(req, &H44, "requested-attributes", "job-impressions")
             AddAttr(req, &H44, "", "job-impressions-completed")
             req.WriteByte(3) ' end-of-attributes
 
@@ -83,7 +82,6 @@ Namespace System.Management
                 If job IsNot Nothing AndAlso tag = &H21 AndAlso valLen = 4 Then ' integer
                     Dim v As Integer = (CInt(b(p)) << 24) Or (CInt(b(p + 1)) << 16) Or (CInt(b(p + 2)) << 8) Or b(p + 3)
                     Select Case name
-                        Case "job-id" : job.Props("JobId") = v
                         Case "job-impressions" : job.Props("TotalPages") = v
                         Case "job-impressions-completed" : job.Props("PagesPrinted") = v
                     End Select
