@@ -302,26 +302,30 @@ Partial Public Class Form1
                 opt_Vorgabe, opt_Eigener, txt_SendTo, txt_MailServer, txt_Port, txt_Benutzer, txt_Kennwort, txt_Sender, txt_Betreff, Lab_ZaehlerGedruckt}
     End Function
 
-    ' Schreibt Schluessel=Wert in die XTools.INI (Abschnitt [XTools]), wie es WritePrivateProfileString täte.
-    Private Sub SchreibeIniWert(Schluessel As String, Wert As String)
+    ' Schreibt jedes Schluessel=Wert in die XTools.INI (Abschnitt [XTools]), wie es WritePrivateProfileString täte.
+    Private Sub SchreibeIniWerte(Werte As Dictionary(Of String, String))
         Dim IniDatei As String = Application.StartupPath & "\XTools.INI"
         Dim Zeilen As New List(Of String)
         If File.Exists(IniDatei) Then Zeilen.AddRange(File.ReadAllLines(IniDatei)) Else Zeilen.Add("[XTools]")
-        Dim Index As Integer = Zeilen.FindIndex(Function(Zeile) Zeile.StartsWith(Schluessel & "="))
-        If Index < 0 Then Zeilen.Add(Schluessel & "=" & Wert) Else Zeilen(Index) = Schluessel & "=" & Wert
+        For Each Wert As KeyValuePair(Of String, String) In Werte
+            Dim Index As Integer = Zeilen.FindIndex(Function(Zeile) Zeile.StartsWith(Wert.Key & "="))
+            If Index < 0 Then Zeilen.Add(Wert.Key & "=" & Wert.Value) Else Zeilen(Index) = Wert.Key & "=" & Wert.Value
+        Next
         File.WriteAllLines(IniDatei, Zeilen)
     End Sub
 
     Private Sub SpeichereIni()
+        Dim Werte As New Dictionary(Of String, String)
         For Each Feld As Object In Einstellungen()
-            If TypeOf Feld Is CheckBox OrElse TypeOf Feld Is RadioButton Then SchreibeIniWert(Feld.Name, CStr(Feld.Checked)) Else SchreibeIniWert(Feld.Name, Feld.Text)
+            If TypeOf Feld Is CheckBox OrElse TypeOf Feld Is RadioButton Then Werte(Feld.Name) = CStr(Feld.Checked) Else Werte(Feld.Name) = Feld.Text
         Next
-        SchreibeIniWert("Ck_EMailMelden", CStr(Ck_EMailMelden))
-        SchreibeIniWert("EMailAdr1", EMailAdr1)
-        SchreibeIniWert("EMailAdr2", EMailAdr2)
-        SchreibeIniWert("OptStandartdrucker", CStr(OptStandartdrucker))
-        SchreibeIniWert("OptEigenDrucker", CStr(OptEigenDrucker))
-        SchreibeIniWert("TxtEigendrucker", TxtEigendrucker)
+        Werte("Ck_EMailMelden") = CStr(Ck_EMailMelden)
+        Werte("EMailAdr1") = EMailAdr1
+        Werte("EMailAdr2") = EMailAdr2
+        Werte("OptStandartdrucker") = CStr(OptStandartdrucker)
+        Werte("OptEigenDrucker") = CStr(OptEigenDrucker)
+        Werte("TxtEigendrucker") = TxtEigendrucker
+        SchreibeIniWerte(Werte)
     End Sub
 
     Private Sub LadeINI()
@@ -416,7 +420,7 @@ Partial Public Class Form1
                 End Try
                 If Uebergeben = True Then
                     Lab_ZaehlerGedruckt.Text = CStr(Val(Lab_ZaehlerGedruckt.Text) + 1)
-                    SchreibeIniWert(Lab_ZaehlerGedruckt.Name, Lab_ZaehlerGedruckt.Text)
+                    SchreibeIniWerte(New Dictionary(Of String, String) From {{Lab_ZaehlerGedruckt.Name, Lab_ZaehlerGedruckt.Text}})
                     Historie(DateiName & " an " & Drucker(i) & " übergeben (" & Kopien & " Exemplar(e))")
                 Else
                     DruckWarErfolgreich = False
@@ -645,8 +649,10 @@ Partial Public Class Form1
     End Function
 
     Private Sub ContextMenuStrip1_Opening(sender As Object, e As CancelEventArgs) Handles ContextMenuStrip1.Opening
-        For i As Integer = 0 To 8
-            TraySchalter()(i).Checked = CType(TrayEinstellungen()(i), Object).Checked
+        Dim Schalter() As ToolStripMenuItem = TraySchalter()
+        Dim Gespiegelt() As Object = TrayEinstellungen()
+        For i As Integer = 0 To Schalter.Length - 1
+            Schalter(i).Checked = Gespiegelt(i).Checked
         Next
     End Sub
 
