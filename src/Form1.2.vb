@@ -11,7 +11,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Holds at most 1001 file names, indices 0 to 1000.
+    ''' Holds the file names of a pass, indices 0 to 1000, more when the folder holds more files.
     ''' </summary>
     Dim LArray(1000) As String
 
@@ -62,7 +62,7 @@ Partial Public Class Form1
             ' Meldung "Es wurden noch keine Programmeinstellungen vorgenommen."
             ' Dieses ist nur beim ersten Programmstart der Hinweis.
             Programmhinweisfenster.ShowDialog()
-            MsgBox("Es wurden noch keine Programmeinstellungen vorgenommen!" & vbCrLf & "Bitte zu allererst alle Einstellungen vornehmen.", MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo, "Hinweis")
+            MsgBox("Es wurden noch keine Programmeinstellungen vorgenommen!" & vbCrLf & "Bitte zu allererst alle Einstellungen vornehmen.", MsgBoxStyle.Information, "Hinweis")
             ' Vorgabewerte für die Programmeinstellungen.
             Txt_InboundPfad.Text = Application.StartupPath & "\INBOUND"
             txt_IntervalInbound.Text = "15"
@@ -137,9 +137,9 @@ Partial Public Class Form1
             i += 1
         Next strPrt
 
-        com_Dr0.SelectedIndex = selIndex
-        ' Only lists 1 to 3 get a blank entry, so those can be set to no printer; com_Dr0 always
-        ' names a real printer.
+        If com_Dr0.Items.Count > 0 Then com_Dr0.SelectedIndex = selIndex
+        ' Only lists 1 to 3 get a blank entry, so those can be set to no printer; com_Dr0 names a
+        ' real printer whenever one is installed.
         com_Dr1.Items.Add("           ")
         Com_Dr2.Items.Add("           ")
         Com_Dr3.Items.Add("           ")
@@ -181,7 +181,7 @@ Partial Public Class Form1
         If Seiten > 50 Then Exit Sub
         ' The timer is stopped for the whole pass so that a tick cannot start a second pass while
         ' DoEvents lets messages through. It is re-enabled at the end while automatic mode is on, since
-        ' the empty Catch lets every exception fall through to that line.
+        ' the Catch lets every exception fall through to that line.
         PruefInterval.Enabled = False
 
         ' ReDim clears the names left over from the previous pass.
@@ -195,6 +195,7 @@ Partial Public Class Form1
             If Verzeichnis.EndsWith("\") And (Verzeichnis.Length > 3) Then Verzeichnis = Verzeichnis.Substring(0, Verzeichnis.Length - 1)
             Dim TagesOrdner As New DirectoryInfo(Verzeichnis)
             Dim aFiles As FileInfo() = TagesOrdner.GetFiles(DateiTypen)
+            If aFiles.Length > LArray.Length Then ReDim LArray(aFiles.Length - 1)
 
             Dim lFile As FileInfo
             Dim IZ As Integer = 0
@@ -260,7 +261,8 @@ Partial Public Class Form1
 
             Statustext.Text = " Warte auf neue Druckaufträge!"
         Catch ex As Exception
-
+            Statustext.Text = " Fehler: " & ex.Message
+            Historie("Fehler: " & ex.Message)
         Finally
 
         End Try

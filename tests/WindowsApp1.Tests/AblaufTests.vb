@@ -79,6 +79,17 @@ Public Class AblaufTests
         Assert.True(File.Exists(Path.Combine(Form.Txt_ProtectionPfad.Text, "b.pdf")))
         Assert.Contains("[A] b.pdf", Form.txt_Aktionsliste.Text)
         Assert.False(Form.PruefInterval.Enabled)
+
+        ' Mehr als 1001 Dokumente auf einmal werden alle geholt. Die Historiendatei wird dabei
+        ' laufend geleert, sonst setzt Mono die Liste mit bis zu 1002 Einträgen minutenlang neu.
+        For i As Integer = 0 To 1001
+            LegePdfAb(Path.Combine(Form.Txt_InboundPfad.Text, "m" & i & ".pdf"))
+        Next
+        Using Leeren As New Timer With {.Interval = 10, .Enabled = True}
+            AddHandler Leeren.Tick, Sub() File.WriteAllText(Historiendatei, "")
+            Form.Button21.PerformClick()
+        End Using
+        Assert.Empty(Directory.GetFiles(Form.Txt_InboundPfad.Text))
         Beende(Form)
     End Sub
 
