@@ -176,8 +176,9 @@ Partial Public Class Form1
     Private Sub HolePDFs()
         Dim DieDatei As String
 
-        ' With Seiten above 50 the pass is skipped without touching PruefInterval, so the timer
-        ' keeps running and tries again on its next tick.
+        ' Seiten is read again first. With Seiten above 50 the pass is skipped without touching
+        ' PruefInterval, so the timer keeps running and tries again on its next tick.
+        HoleDWSchl()
         If Seiten > 50 Then Exit Sub
         ' The timer is stopped for the whole pass so that a tick cannot start a second pass while
         ' DoEvents lets messages through. It is re-enabled at the end while automatic mode is on, since
@@ -434,7 +435,14 @@ Partial Public Class Form1
         ' Ein fehlerhaftes Dokument kommt in den Fehler-Ordner, damit es nicht wieder gedruckt wird.
         If DruckWarErfolgreich = False And txt_Error.Text <> "" Then
             Directory.CreateDirectory(txt_Error.Text)
-            File.Move(DieDatei, txt_Error.Text & "\" & DateiName)
+            ' Ein Name, der dort schon steht, bekommt eine Nummer davor, wie beim Archivieren.
+            Dim Fehlerziel As String = txt_Error.Text & "\" & DateiName
+            Dim Nr As Integer = 0
+            Do While File.Exists(Fehlerziel)
+                Nr += 1
+                Fehlerziel = txt_Error.Text & "\" & Nr & "_" & DateiName
+            Loop
+            File.Move(DieDatei, Fehlerziel)
             Historie(DateiName & " nach " & txt_Error.Text & " verschoben")
         End If
     End Sub

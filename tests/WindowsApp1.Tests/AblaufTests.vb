@@ -151,6 +151,11 @@ Public Class AblaufTests
         Assert.True(File.Exists(Path.Combine(Ordner, "Fehler", "d.pdf")))
         Assert.False(File.Exists(Path.Combine(Form.Txt_ProtectionPfad.Text, "d.pdf")))
         Assert.Equal("0", Form.Lab_ZaehlerGedruckt.Text)
+
+        ' Ein gleichnamiges Dokument, das wieder scheitert, kommt mit neuem Namen dazu.
+        LegePdfAb(Path.Combine(Form.Txt_InboundPfad.Text, "d.pdf"))
+        Form.Button21.PerformClick()
+        Assert.True(File.Exists(Path.Combine(Ordner, "Fehler", "1_d.pdf")))
         Beende(Form)
     End Sub
 
