@@ -435,14 +435,7 @@ Partial Public Class Form1
         ' Ein fehlerhaftes Dokument kommt in den Fehler-Ordner, damit es nicht wieder gedruckt wird.
         If DruckWarErfolgreich = False And txt_Error.Text <> "" Then
             Directory.CreateDirectory(txt_Error.Text)
-            ' Ein Name, der dort schon steht, bekommt eine Nummer davor, wie beim Archivieren.
-            Dim Fehlerziel As String = txt_Error.Text & "\" & DateiName
-            Dim Nr As Integer = 0
-            Do While File.Exists(Fehlerziel)
-                Nr += 1
-                Fehlerziel = txt_Error.Text & "\" & Nr & "_" & DateiName
-            Loop
-            File.Move(DieDatei, Fehlerziel)
+            File.Move(DieDatei, FreierName(txt_Error.Text, DateiName))
             Historie(DateiName & " nach " & txt_Error.Text & " verschoben")
         End If
     End Sub
@@ -475,13 +468,8 @@ Partial Public Class Form1
 
         Directory.CreateDirectory(Txt_ProtectionPfad.Text)
         Dim Endung As String = If(chk_EsSollGezipptWerden.Checked, ".gz", "")
-        Dim Ziel As String = Txt_ProtectionPfad.Text & "\" & DateiName & Endung
-        Dim Nr As Integer = 0
-        Do While File.Exists(Ziel)
-            Nr += 1
-            Ziel = Txt_ProtectionPfad.Text & "\" & Nr & "_" & DateiName & Endung
-        Loop
-        If Nr > 0 Then Historie("[R] " & DateiName & " umbenannt in " & Mid(Ziel, InStrRev(Ziel, "\") + 1))
+        Dim Ziel As String = FreierName(Txt_ProtectionPfad.Text, DateiName & Endung)
+        If Ziel <> Txt_ProtectionPfad.Text & "\" & DateiName & Endung Then Historie("[R] " & DateiName & " umbenannt in " & Mid(Ziel, InStrRev(Ziel, "\") + 1))
 
         If chk_EsSollGezipptWerden.Checked = True Then
             Using Quelle As FileStream = File.OpenRead(DieDatei), Gezippt As New GZipStream(File.Create(Ziel), CompressionMode.Compress)
@@ -494,6 +482,17 @@ Partial Public Class Form1
             Historie("[A] " & DateiName & " archiviert nach " & Ziel)
         End If
     End Sub
+
+    ' Pfad im Ordner für Name; ein Name, der dort schon steht, bekommt eine Nummer davor (1_Name, 2_Name, ...).
+    Private Function FreierName(Ordner As String, Name As String) As String
+        Dim Ziel As String = Ordner & "\" & Name
+        Dim Nr As Integer = 0
+        Do While File.Exists(Ziel)
+            Nr += 1
+            Ziel = Ordner & "\" & Nr & "_" & Name
+        Loop
+        Return Ziel
+    End Function
 
     Private Function SendeEMAil(Benutzer As String, Empfaenger As String, Nachricht As String, Server As String, Anhang As String) As Boolean
         Try
