@@ -262,8 +262,7 @@ Partial Public Class Form1
 
             Statustext.Text = " Warte auf neue Druckaufträge!"
         Catch ex As Exception
-            Statustext.Text = " Fehler: " & ex.Message
-            Historie("Fehler: " & ex.Message)
+            GeneralErrorHandler(Me, New Threading.ThreadExceptionEventArgs(ex))
         Finally
 
         End Try
@@ -289,7 +288,7 @@ Partial Public Class Form1
         VorgabeHinweisText = txt_Nachrichtentext.Text
     End Sub
 
-    ' Unbehandelte Fehler im UI-Thread: Eintrag in der Historie und in der Statuszeile, das Programm läuft weiter.
+    ' Unbehandelte Fehler im UI-Thread und ein fehlgeschlagener Durchlauf von HolePDFs: Eintrag in der Historie und in der Statuszeile, das Programm läuft weiter.
     Private Sub GeneralErrorHandler(sender As Object, e As Threading.ThreadExceptionEventArgs)
         Historie("Fehler: " & e.Exception.Message)
         Statustext.Text = " Fehler: " & e.Exception.Message
