@@ -1,4 +1,4 @@
-' J2 Einstellungsbereich, J3 Speichern, J4 Automatik, J5 Sofort holen, J6 Drucken, J7 Aufräumen.
+' Einstellungsbereich, Speichern, Automatik, Sofort holen, Drucken, Aufräumen.
 Public Class AblaufTests
 
     <Fact>

@@ -1,4 +1,4 @@
-' J13 PDF anzeigen, J14 Archiv durchsuchen, J15 Beenden, J16 Systemtray.
+' PDF anzeigen, Archiv durchsuchen, Beenden, Systemtray.
 Public Class BedienungTests
 
     <Fact>

@@ -1,4 +1,4 @@
-' J10 Eingangsmeldung und Tagesbericht, J11 Test-Mails, J12 Tagesbericht manuell drucken.
+' Eingangsmeldung und Tagesbericht, Test-Mails, Tagesbericht manuell drucken.
 Public Class EMailTests
 
     ' Stellt die Mail-Einstellungen auf den SMTP-Server dieses Rechners und leert dessen Maildir.

@@ -1,4 +1,4 @@
-' J1 Start, J8 Druckerwarteschlange, J9 Historie, J17 Fehler.
+' Start, Druckerwarteschlange, Historie, Fehler.
 Public Class StartTests
 
     <Fact>
