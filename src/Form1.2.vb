@@ -1,11 +1,8 @@
 Imports System.IO
-Imports System.Windows.Shell
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement.Tab
 Imports System.ComponentModel
 Imports System.IO.Compression
 Imports System.Management
 Imports Gnostice.Documents
-Imports Gnostice.Documents.UI.WinForms
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
