@@ -22,10 +22,6 @@ Partial Public Class Form1
         ' GeneralErrorHandler.
         AddHandler Application.ThreadException, AddressOf GeneralErrorHandler
 
-        Dim assemblies As Reflection.Assembly
-        Dim assemblyName As Reflection.AssemblyName
-        assemblies = System.Reflection.Assembly.GetExecutingAssembly()
-        assemblyName = assemblies.GetName()
         Dim Pfad As String
         Pfad = Application.StartupPath
         Debug.Print(Pfad)
@@ -34,20 +30,16 @@ Partial Public Class Form1
 
         Framework.ActivateLicense("YOUR-LICENSE-KEY")
 
-        Dim AppVersion As String = assemblyName.Version.ToString()
         Me.Text = "PDF xTools Butler V1.0.0.22"
 
         If File.Exists(Pfad & "\Firmenlogo.JPG") Then
             PictureBox1.BackgroundImageLayout = ImageLayout.Stretch
             PictureBox1.BackgroundImage = Image.FromFile(Pfad & "\Firmenlogo.JPG")
-        Else
         End If
 
         ' Created empty when absent, so the file exists from the first start on.
         If Not File.Exists(Application.StartupPath & "\Eigener.txt") Then
-            Dim stream As FileStream = File.Create(Application.StartupPath & "\Eigener.txt")
-            stream.Close()
-            stream.Dispose()
+            File.Create(Application.StartupPath & "\Eigener.txt").Dispose()
         End If
 
         'INI-Datei anlegen beim Start der Anwendung:
@@ -146,14 +138,9 @@ Partial Public Class Form1
 
         txt_Aktionsliste.Text = GetFileContents(Application.StartupPath & "\XTools.tmp")
 
-        Dim Dietag As String = ""
-        Dim Meldung As String = ""
-
         MyBase.Show()
         Me.Update()
-        ' Dietag and Meldung are empty here, so the entry reads "[ Programmneustart  ]" after the
-        ' date and time.
-        addToTxtFileStr(Application.StartupPath & "\XTools.tmp", Format(Now, "ddd, d MMM yyyy") & " " & Format(Now, "Short time") & "  [ Programmneustart " & Dietag & Meldung & " ]", True, False)
+        addToTxtFileStr(Application.StartupPath & "\XTools.tmp", Format(Now, "ddd, d MMM yyyy") & " " & Format(Now, "Short time") & "  [ Programmneustart  ]", True, False)
         ' Reloaded so the list shows the restart entry just written.
         txt_Aktionsliste.Text = GetFileContents(Application.StartupPath & "\XTools.tmp")
 
@@ -230,7 +217,7 @@ Partial Public Class Form1
 
             ' IZ counts the files found, not the files printed, so the count in the message
             ' includes files whose print failed. No message is built when the folder was empty.
-            If chk_SendTo.Checked = True And Val(IZ) > 0 Then ' E-Mail versenden.
+            If chk_SendTo.Checked = True And IZ > 0 Then ' E-Mail versenden.
                 If opt_Vorgabe.Checked = True Then
                     ' The standard text is rebuilt only with opt_Vorgabe. With opt_Eigener,
                     ' whatever is already in txt_Nachrichtentext is used unchanged.
@@ -260,8 +247,6 @@ Partial Public Class Form1
             Statustext.Text = " Warte auf neue Druckaufträge!"
         Catch ex As Exception
             GeneralErrorHandler(Me, New Threading.ThreadExceptionEventArgs(ex))
-        Finally
-
         End Try
         HoleDWSchl()
         PruefInterval.Enabled = RadioButton1.Checked
