@@ -178,8 +178,8 @@ Partial Public Class Form1
             ' A trailing backslash is removed except on a drive root, so "D:\IN\" becomes "D:\IN"
             ' while "C:\" (length 3) stays as it is.
             If Verzeichnis.EndsWith("\") And (Verzeichnis.Length > 3) Then Verzeichnis = Verzeichnis.Substring(0, Verzeichnis.Length - 1)
-            Dim TagesOrdner As New DirectoryInfo(Verzeichnis)
-            Dim aFiles As FileInfo() = TagesOrdner.GetFiles(DateiTypen)
+            Dim InboundOrdner As New DirectoryInfo(Verzeichnis)
+            Dim aFiles As FileInfo() = InboundOrdner.GetFiles(DateiTypen)
             If aFiles.Length > LArray.Length Then ReDim LArray(aFiles.Length - 1)
 
             Dim lFile As FileInfo
