@@ -1,10 +1,6 @@
 ' Stand-in for System.Management's WMI query "SELECT * FROM Win32_PrintJob" (no WMI on Linux/Mono):
 ' answered from CUPS by an IPP Get-Jobs request (not-completed jobs) over HTTP.
 ' One ManagementObject per job: TotalPages = job-impressions, PagesPrinted = job-impressions-completed (0 if not reported).
-Imports System.Collections.Generic
-Imports System.IO
-Imports System.Net
-Imports System.Text
 
 Namespace System.Management
 
